@@ -1,0 +1,121 @@
+Public Class Form1
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+
+        Dim Water, Electric, Mortgage, Realstate, Grocery, Income, Gas, Total As Single
+
+        ' Each assignment converts the text to Single implicitly; an empty or non-numeric box
+        ' throws InvalidCastException, so every field needs a number before Calculate.
+        Water = TextBox1.Text
+        Electric = TextBox2.Text
+        Mortgage = TextBox3.Text
+        Realstate = TextBox4.Text
+        Grocery = TextBox5.Text
+        Income = TextBox6.Text
+        Gas = TextBox7.Text
+
+        Total = Water + Electric + Mortgage + Realstate + Grocery + Income + Gas
+
+        TextBox15.Text = Total
+
+    End Sub
+
+    Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
+
+        Dim Percent, Total, Income As Single
+
+        ' Reads the shown total, so Calculate must run first; a total of zero yields Infinity or
+        ' NaN rather than an error.
+        Total = TextBox15.Text
+        Income = TextBox6.Text
+        ' The result is a fraction, not a percent: 150 / 600 gives 0.25.
+        Percent = Income / Total
+        TextBox13.Text = Percent
+
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+
+        Dim Percent, Total, Bills As Single
+
+        Total = TextBox15.Text
+        Bills = TextBox1.Text
+        Percent = Bills / Total
+        TextBox8.Text = Percent
+
+    End Sub
+
+    Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
+
+        Dim Total, Electric, ElecPer As Object
+
+        ' Object variables make the division late-bound; both strings are converted to numbers at
+        ' run time.
+        Total = TextBox15.Text
+        Electric = TextBox2.Text
+        ElecPer = Electric / Total
+        TextBox9.Text = ElecPer
+
+    End Sub
+
+    Private Sub Button10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
+
+        ' Only OK closes; Cancel leaves the form open.
+        If MsgBox(" Are You Sure You Want To Close", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
+            Me.Close()
+        End If
+
+    End Sub
+
+    Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
+
+        Dim Mortgage, Total, MorPer As Object
+
+        Total = TextBox15.Text
+        Mortgage = TextBox4.Text
+        MorPer = Mortgage / Total
+        TextBox11.Text = MorPer
+
+    End Sub
+
+    Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
+
+        Dim GroPer, Total, Grocery As Object
+
+        Total = TextBox15.Text
+        Grocery = TextBox5.Text
+        GroPer = Grocery / Total
+        TextBox12.Text = GroPer
+
+    End Sub
+
+    Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
+
+        Dim Percent, Total, Gas As Single
+
+        Total = TextBox15.Text
+        Gas = TextBox7.Text
+        Percent = Gas / Total
+        TextBox14.Text = Percent
+
+    End Sub
+
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+
+        Dim Total, Electric, ElecPer As Single
+
+        Total = TextBox15.Text
+        Electric = TextBox3.Text
+        ElecPer = Electric / Total
+        TextBox10.Text = ElecPer
+
+    End Sub
+
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+
+        ' Modal; Form1 stays blocked until the calculator window closes.
+        Form2.ShowDialog()
+
+    End Sub
+
+End Class

@@ -1,0 +1,54 @@
+Imports System.Diagnostics
+
+Public Class Form1
+
+#Region " Properties and Variables "
+
+#End Region
+
+#Region " Subs "
+
+	Public Sub New()
+		InitializeComponent()
+		UpdateProcessList()
+	End Sub
+
+	Private Sub UpdateProcessList()
+		lstProcesses.Items.Clear()
+		For Each proc As Process In Process.GetProcesses()
+			' btnKill_Click parses this "name - id" format.
+			lstProcesses.Items.Add(proc.ProcessName + " - " + proc.Id.ToString())
+		Next
+
+		lstProcesses.Sorted = True
+		lstProcesses.Text = "Processes running: " + lstProcesses.Items.Count.ToString()
+	End Sub
+
+	Private Sub btnUpdateProcessList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateProcessList.Click
+		UpdateProcessList()
+	End Sub
+
+	Private Sub btnKill_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKill.Click
+		If lstProcesses.SelectedItems.Count <= 0 Then
+			MessageBox.Show("Click on a process name to select it.", "No Process Selected")
+			Return
+		End If
+
+		For Each proc As Process In Process.GetProcesses()
+			Dim parts As String() = lstProcesses.SelectedItem.ToString().Split(New Char() {"-"c})
+			' Names may contain hyphens, so every part but the last is rejoined: "my-app - 12"
+			' gives "my-app".
+			Dim processName As String = String.Join("-", parts, 0, parts.Length - 1).Trim()
+			Dim processID As Integer = Convert.ToInt32(parts(parts.Length - 1).Trim())
+
+			' Name and ID must both match, so an ID since reused by another process is not killed.
+			If proc.ProcessName = processName And proc.Id = processID Then
+				proc.Kill()
+			End If
+		Next
+		UpdateProcessList()
+	End Sub
+
+#End Region
+
+End Class
