@@ -69,23 +69,28 @@ Public Class Form2
                 If s = "//" OrElse s.StartsWith("//") Then
 
                     startIndex = str.IndexOf("//")
-                    Dim strComment = str.Substring(startIndex, str.Length - index)
+                    Dim strComment = str.Substring(startIndex, str.Length - startIndex)
 
+                    ' The selection is widened over the comment to the end of the line, which is
+                    ' colored without changing the text; the caret is put back and Exit For stops
+                    ' coloring the rest of this line.
+                    RichTextBox1.SelectionLength = strComment.Length
                     RichTextBox1.SelectionColor = Color.Green
                     RichTextBox1.SelectionFont = New Font("Courier New", 10, FontStyle.Regular)
-                    ' Assigning SelectedText changes the text, which raises TextChanged again.
-                    ' Exit For then stops coloring the rest of this line.
-                    RichTextBox1.SelectedText = strComment
+                    RichTextBox1.SelectionStart = selectionStart
+                    RichTextBox1.SelectionLength = selectionLength
                     Exit For
 
                 ElseIf s = "'" OrElse s.StartsWith("'") Then
 
                     startIndex = str.IndexOf("'")
-                    Dim strComment = str.Substring(startIndex, str.Length - index)
+                    Dim strComment = str.Substring(startIndex, str.Length - startIndex)
 
+                    RichTextBox1.SelectionLength = strComment.Length
                     RichTextBox1.SelectionColor = Color.DarkGreen
                     RichTextBox1.SelectionFont = New Font("Courier New", 10, FontStyle.Regular)
-                    RichTextBox1.SelectedText = strComment
+                    RichTextBox1.SelectionStart = selectionStart
+                    RichTextBox1.SelectionLength = selectionLength
                     Exit For
                 Else
                     Dim keywords() As String = _
