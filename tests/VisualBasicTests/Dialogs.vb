@@ -16,16 +16,19 @@ Module Dialogs
     ''' <summary>The text of each message box, in the order they opened.</summary>
     Public ReadOnly Messages As New List(Of String)
 
-    ''' <summary>Clears what an earlier test left.</summary>
+    ''' <summary>Clears what an earlier test left, and starts answering on this test's thread.</summary>
     Public Sub Reset()
         answers.Clear()
+        ' A closed dialog is hidden, not disposed: a default instance may show again.
+        answered.Clear()
         Messages.Clear()
+        timer.Stop()
+        timer.Start()
     End Sub
 
     ''' <summary>Hands the next modal window that opens to answer.</summary>
     Public Sub Answer(ByVal answer As Action(Of Form))
         answers.Enqueue(answer)
-        timer.Start()
     End Sub
 
     ''' <summary>Closes the next message box (or dialog) with result.</summary>
@@ -87,13 +90,14 @@ Module Dialogs
     End Function
 
     Private Sub timer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timer.Tick
-        If answers.Count = 0 Then Return
         For Each window As Form In Application.OpenForms
             If window.Modal AndAlso window.Visible AndAlso answered.Add(window) Then
                 Dim text = window.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
                 If text IsNot Nothing Then Messages.Add(CStr(text.GetValue(window)))
+                ' A window that no test expects is closed, so that its test fails instead of waiting.
+                Dim handle = If(answers.Count > 0, answers.Dequeue(), Sub(unexpected As Form) unexpected.Close())
                 ' Answered from the message loop, so that a window the answer opens is answered too.
-                window.BeginInvoke(answers.Dequeue(), window)
+                window.BeginInvoke(handle, window)
                 Return
             End If
         Next

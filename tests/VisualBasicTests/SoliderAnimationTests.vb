@@ -2,6 +2,10 @@ Imports Solider_Animation
 
 Public Class SoliderAnimationTests
 
+    Public Sub New()
+        Reset()
+    End Sub
+
     <Fact>
     Public Sub FireMovesTheThreeBulletsTwoPixelsATick()
         Using form As New Form1
