@@ -70,6 +70,19 @@ Module Dialogs
         Return file
     End Function
 
+    ''' <summary>What the speech stand-in writes while the action runs.</summary>
+    Public Function Spoken(ByVal action As Action) As String
+        Dim output As New StringWriter
+        Dim standardOutput = Console.Out
+        Console.SetOut(output)
+        Try
+            action()
+        Finally
+            Console.SetOut(standardOutput)
+        End Try
+        Return output.ToString()
+    End Function
+
     ''' <summary>Calls a control's protected On… method, as the control does when the event comes.</summary>
     Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal e As EventArgs)
         target.GetType().GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})

@@ -89,18 +89,13 @@ Public Class PictureToPdfTests
         Dim payload = System.Text.Encoding.ASCII.GetBytes("ICC_PROFILE" & ChrW(0) & ChrW(1) & ChrW(1)).Concat(profile).ToArray()
         Dim jpeg = File.ReadAllBytes(picture)
         File.WriteAllBytes(picture, jpeg.Take(2).Concat({&HFF, &HE2, 0, CByte(payload.Length + 2)}.Select(Function(b) CByte(b))).Concat(payload).Concat(jpeg.Skip(2)).ToArray())
-        Dim spoken As New StringWriter
-        Dim standardOutput = Console.Out
-        Console.SetOut(spoken)
-        Try
-            Using form = Converter(picture)
-                AnswerFile(TempFile(".pdf"))
-                form.Button1.PerformClick()
-            End Using
-        Finally
-            Console.SetOut(standardOutput)
-        End Try
-        Assert.Contains("Error In Processing Pdf, Because 2 Component(s) is not supported", spoken.ToString())
+        Dim spoken = Dialogs.Spoken(Sub()
+                                        Using form = Converter(picture)
+                                            AnswerFile(TempFile(".pdf"))
+                                            form.Button1.PerformClick()
+                                        End Using
+                                    End Sub)
+        Assert.Contains("Error In Processing Pdf, Because 2 Component(s) is not supported", spoken)
     End Sub
 
 End Class

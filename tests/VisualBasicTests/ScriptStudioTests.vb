@@ -15,19 +15,6 @@ Public Class ScriptStudioTests
         Return form
     End Function
 
-    ''' <summary>What the speech stand-in writes while the action runs.</summary>
-    Private Shared Function Spoken(ByVal action As Action) As String
-        Dim output As New StringWriter
-        Dim standardOutput = Console.Out
-        Console.SetOut(output)
-        Try
-            action()
-        Finally
-            Console.SetOut(standardOutput)
-        End Try
-        Return output.ToString()
-    End Function
-
     <Fact>
     Public Sub TheStartUpWindowShowsBeforeTheEditor()
         Dim editorShown = True
