@@ -17,7 +17,11 @@ Public Class Form1
 		lstProcesses.Items.Clear()
 		For Each proc As Process In Process.GetProcesses()
 			' btnKill_Click parses this "name - id" format.
-			lstProcesses.Items.Add(proc.ProcessName + " - " + proc.Id.ToString())
+			Try
+				lstProcesses.Items.Add(proc.ProcessName + " - " + proc.Id.ToString())
+			Catch ex As InvalidOperationException
+				' The process has exited since the list was taken: it is passed over.
+			End Try
 		Next
 
 		lstProcesses.Sorted = True
@@ -42,9 +46,13 @@ Public Class Form1
 			Dim processID As Integer = Convert.ToInt32(parts(parts.Length - 1).Trim())
 
 			' Name and ID must both match, so an ID since reused by another process is not killed.
-			If proc.ProcessName = processName And proc.Id = processID Then
-				proc.Kill()
-			End If
+			Try
+				If proc.ProcessName = processName And proc.Id = processID Then
+					proc.Kill()
+				End If
+			Catch ex As InvalidOperationException
+				' The process has exited since the list was taken: Kill goes on with the rest.
+			End Try
 		Next
 		UpdateProcessList()
 	End Sub

@@ -36,6 +36,25 @@ Public Class ProcessKillerTests
     End Sub
 
     <Fact>
+    Public Sub ListAndKillPassOverProcessesThatExitMeanwhile()
+        Using busy = Process.Start("bash", "-c ""while true; do sleep 0.01; done""")
+            Try
+                For attempt = 1 To 10
+                    Using sleeper = Process.Start("sleep", "600"), form As New Form1
+                        form.Show()
+                        Part(Of ListBox)(form, "lstProcesses").SelectedItem = Entry(sleeper)
+                        Part(Of Button)(form, "btnKill").PerformClick()
+                        Assert.True(sleeper.WaitForExit(5000))
+                        Assert.Contains(Entry(Process.GetCurrentProcess()), Part(Of ListBox)(form, "lstProcesses").Items.Cast(Of String)())
+                    End Using
+                Next
+            Finally
+                busy.Kill()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub KillWithNothingSelectedAsksForASelection()
         Using form As New Form1
             form.Show()
