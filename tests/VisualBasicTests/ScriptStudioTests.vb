@@ -132,6 +132,16 @@ Public Class ScriptStudioTests
     End Sub
 
     <Fact>
+    Public Sub ClickingTheStatusBarLabelSaysDisablingIsComingSoon()
+        Using form = Editor()
+            form.TrackBar1.Value = 40
+            Dim label = form.StatusStrip1.GetItemAt(10, 10)
+            Assert.Equal("Speak (volume 100): Feature  To  Disable  Is  Coming Soon." & Environment.NewLine,
+                         Spoken(Sub() label.PerformClick()))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub ScriptingDictionaryDefinesAnExactEntry()
         Using form = Editor()
             form.ToolStripTextBox1.Text = "Di"
