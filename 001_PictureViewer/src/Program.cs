@@ -1,3 +1,4 @@
+using System;
 using System.Windows.Forms;
 
 static class Program
@@ -43,10 +44,21 @@ namespace PictureViewer
             // ImageBox
             Program.ImageBox.Dock = DockStyle.Fill;
 
-            // When the dialog is cancelled, the empty picture box is still added, so the window
-            // opens blank.
+            // When the dialog is cancelled, or the chosen file is no picture, the empty picture box
+            // is still added, so the window opens blank.
             if (result == DialogResult.OK)
-                Program.ImageBox.Load(Program.opendlg.FileName);
+            {
+                // GDI+ refuses a file that is no picture with ArgumentException, or under Mono
+                // with OutOfMemoryException.
+                try
+                {
+                    Program.ImageBox.Load(Program.opendlg.FileName);
+                }
+                catch (Exception ex) when (ex is ArgumentException || ex is OutOfMemoryException)
+                {
+                    MessageBox.Show("The chosen file is not a picture.", "Picture Viewer");
+                }
+            }
 
             Program.MainForm.Controls.Add(Program.ImageBox);
 
