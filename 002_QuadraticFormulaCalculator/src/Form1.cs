@@ -478,11 +478,20 @@ namespace Quadratic_Formula_Calculator
         {
             // The three coefficients are read as single precision, then widened to double for the
             // formula and narrowed back to float for display.
-            float a = Conversions.ToSingle(TextBox1.Text);
-            float b = Conversions.ToSingle(TextBox2.Text);
-            float c = Conversions.ToSingle(TextBox3.Text);
+            float a, b, c;
+            try
+            {
+                a = Conversions.ToSingle(TextBox1.Text);
+                b = Conversions.ToSingle(TextBox2.Text);
+                c = Conversions.ToSingle(TextBox3.Text);
+            }
+            catch (InvalidCastException)
+            {
+                MessageBox.Show("Please enter a number for a, b and c.", "Quadratic Formula Calculator");
+                return;
+            }
             // Conversions.ToSingle throws on text that is not a number, including an empty box,
-            // and nothing here catches it. A negative discriminant makes Math.Sqrt return NaN, so
+            // and the catch above reports it. A negative discriminant makes Math.Sqrt return NaN, so
             // both roots show NaN as the form's label says. Example: a=1, b=-3, c=2 gives
             // sqrt(9-8)=1, so x1=(3+1)/2=2 and x2=(3-1)/2=1.
             float x1 = (float)((-b + Math.Sqrt(Math.Pow(b, 2) - 4 * a * c)) / (2 * a));
