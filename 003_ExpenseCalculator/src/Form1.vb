@@ -4,19 +4,23 @@ Public Class Form1
 
         Dim Water, Electric, Mortgage, Realstate, Grocery, Income, Gas, Total As Single
 
-        ' Each assignment converts the text to Single implicitly; an empty or non-numeric box
-        ' throws InvalidCastException, so every field needs a number before Calculate.
-        Water = TextBox1.Text
-        Electric = TextBox2.Text
-        Mortgage = TextBox3.Text
-        Realstate = TextBox4.Text
-        Grocery = TextBox5.Text
-        Income = TextBox6.Text
-        Gas = TextBox7.Text
+        Try
+            ' Each assignment converts the text to Single implicitly; an empty or non-numeric box
+            ' throws InvalidCastException, which the Catch reports.
+            Water = TextBox1.Text
+            Electric = TextBox2.Text
+            Mortgage = TextBox3.Text
+            Realstate = TextBox4.Text
+            Grocery = TextBox5.Text
+            Income = TextBox6.Text
+            Gas = TextBox7.Text
 
-        Total = Water + Electric + Mortgage + Realstate + Grocery + Income + Gas
+            Total = Water + Electric + Mortgage + Realstate + Grocery + Income + Gas
 
-        TextBox15.Text = Total
+            TextBox15.Text = Total
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -26,11 +30,15 @@ Public Class Form1
 
         ' Reads the shown total, so Calculate must run first; a total of zero yields Infinity or
         ' NaN rather than an error.
-        Total = TextBox15.Text
-        Income = TextBox6.Text
-        ' The result is a fraction, not a percent: 150 / 600 gives 0.25.
-        Percent = Income / Total
-        TextBox13.Text = Percent
+        Try
+            Total = TextBox15.Text
+            Income = TextBox6.Text
+            ' The result is a fraction, not a percent: 150 / 600 gives 0.25.
+            Percent = Income / Total
+            TextBox13.Text = Percent
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -38,10 +46,14 @@ Public Class Form1
 
         Dim Percent, Total, Bills As Single
 
-        Total = TextBox15.Text
-        Bills = TextBox1.Text
-        Percent = Bills / Total
-        TextBox8.Text = Percent
+        Try
+            Total = TextBox15.Text
+            Bills = TextBox1.Text
+            Percent = Bills / Total
+            TextBox8.Text = Percent
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -49,12 +61,16 @@ Public Class Form1
 
         Dim Total, Electric, ElecPer As Object
 
-        ' Object variables make the division late-bound; both strings are converted to numbers at
-        ' run time.
-        Total = TextBox15.Text
-        Electric = TextBox2.Text
-        ElecPer = Electric / Total
-        TextBox9.Text = ElecPer
+        Try
+            ' Object variables make the division late-bound; both strings are converted to numbers at
+            ' run time.
+            Total = TextBox15.Text
+            Electric = TextBox2.Text
+            ElecPer = Electric / Total
+            TextBox9.Text = ElecPer
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -71,10 +87,14 @@ Public Class Form1
 
         Dim Mortgage, Total, MorPer As Object
 
-        Total = TextBox15.Text
-        Mortgage = TextBox4.Text
-        MorPer = Mortgage / Total
-        TextBox11.Text = MorPer
+        Try
+            Total = TextBox15.Text
+            Mortgage = TextBox4.Text
+            MorPer = Mortgage / Total
+            TextBox11.Text = MorPer
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -82,10 +102,14 @@ Public Class Form1
 
         Dim GroPer, Total, Grocery As Object
 
-        Total = TextBox15.Text
-        Grocery = TextBox5.Text
-        GroPer = Grocery / Total
-        TextBox12.Text = GroPer
+        Try
+            Total = TextBox15.Text
+            Grocery = TextBox5.Text
+            GroPer = Grocery / Total
+            TextBox12.Text = GroPer
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -93,10 +117,14 @@ Public Class Form1
 
         Dim Percent, Total, Gas As Single
 
-        Total = TextBox15.Text
-        Gas = TextBox7.Text
-        Percent = Gas / Total
-        TextBox14.Text = Percent
+        Try
+            Total = TextBox15.Text
+            Gas = TextBox7.Text
+            Percent = Gas / Total
+            TextBox14.Text = Percent
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 
@@ -104,10 +132,14 @@ Public Class Form1
 
         Dim Total, Electric, ElecPer As Single
 
-        Total = TextBox15.Text
-        Electric = TextBox3.Text
-        ElecPer = Electric / Total
-        TextBox10.Text = ElecPer
+        Try
+            Total = TextBox15.Text
+            Electric = TextBox3.Text
+            ElecPer = Electric / Total
+            TextBox10.Text = ElecPer
+        Catch ex As InvalidCastException
+            MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
+        End Try
 
     End Sub
 

@@ -17,15 +17,21 @@ Public Class ExpenseCalculatorTests
     End Function
 
     <Fact>
-    Public Sub CalculateShowsTheSumOfTheSevenExpenses()
+    Public Sub CalculateShowsTheSumOfTheSevenExpensesAndReportsAnEmptyBox()
         Using form = Expenses()
             form.Button1.PerformClick()
             Assert.Equal("280", form.TextBox15.Text)
+            ' An empty box is reported and the total stays.
+            form.TextBox7.Text = ""
+            AnswerWith()
+            form.Button1.PerformClick()
+            Assert.Equal("280", form.TextBox15.Text)
+            Assert.Equal({"Please Enter A Number In Each Box."}, Messages)
         End Using
     End Sub
 
     <Fact>
-    Public Sub EachRowsPercentButtonDividesItsAmountByTheTotal()
+    Public Sub EachRowsPercentButtonDividesItsAmountByTheTotalOrReportsNoTotal()
         Using form = Expenses()
             form.TextBox15.Text = "200"
             Dim buttons = {form.Button3, form.Button4, form.Button5, form.Button6, form.Button7, form.Button8, form.Button9}
@@ -34,6 +40,13 @@ Public Class ExpenseCalculatorTests
                 buttons(row).PerformClick()
                 Assert.Equal(((row + 1) * 10 / 200).ToString(), results(row).Text)
             Next
+            ' Without a total each button reports it.
+            form.TextBox15.Text = ""
+            For row = 0 To 6
+                AnswerWith()
+                buttons(row).PerformClick()
+            Next
+            Assert.Equal(Enumerable.Repeat("Please Enter A Number In Each Box.", 7), Messages)
         End Using
     End Sub
 
