@@ -44,7 +44,9 @@ Public Class Form1
             ' A repeat count of 0 makes the animation loop forever.
             e1.SetRepeat(0)
             For i = 0 To lstFrames.Items.Count - 1
-                e1.AddFrame(Image.FromFile(CStr(lstFrames.Items.Item(i))))
+                Using frame As Image = Image.FromFile(CStr(lstFrames.Items.Item(i)))
+                    e1.AddFrame(frame)
+                End Using
             Next i
             ' The file must be finished before the decoder reads it back.
             e1.Finish()
