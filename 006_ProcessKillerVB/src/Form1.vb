@@ -25,7 +25,8 @@ Public Class Form1
 		Next
 
 		lstProcesses.Sorted = True
-		lstProcesses.Text = "Processes running: " + lstProcesses.Items.Count.ToString()
+		statusStrip1.Items.Clear()
+		statusStrip1.Items.Add("Processes running: " + lstProcesses.Items.Count.ToString())
 	End Sub
 
 	Private Sub btnUpdateProcessList_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUpdateProcessList.Click
@@ -52,6 +53,9 @@ Public Class Form1
 				End If
 			Catch ex As InvalidOperationException
 				' The process has exited since the list was taken: Kill goes on with the rest.
+			Catch ex As System.ComponentModel.Win32Exception
+				' The user may not end this process, as with a system or elevated one.
+				MessageBox.Show(processName + " could not be killed.", "Process Not Killed")
 			End Try
 		Next
 		UpdateProcessList()
