@@ -7,7 +7,7 @@ Public Class Form2
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
-
+        Dim pdfStream As IO.FileStream = Nothing
         Try
 
             'Set Save Dialog
@@ -26,7 +26,8 @@ Public Class Form2
 
             ' FileMode.Create empties any existing file at this path as soon as the writer is
             ' made.
-            Dim pdfwriter As PdfWriter = PdfWriter.GetInstance(pdfDoc, New IO.FileStream(Save_Dialog.FileName, IO.FileMode.Create))
+            pdfStream = New IO.FileStream(Save_Dialog.FileName, IO.FileMode.Create)
+            Dim pdfwriter As PdfWriter = PdfWriter.GetInstance(pdfDoc, pdfStream)
             'Open PDF Document
             If CheckBox1.Checked = True Then
                 ' Encryption must be set before Open. The key box text is the user password, and
@@ -55,12 +56,16 @@ Public Class Form2
             pdfDoc.Close()
 
 
-        Catch ex As PdfException
+        Catch ex As Exception
 
             'Speak Error Message
             Dim PDF_Error_Message As New Speech.Synthesis.SpeechSynthesizer
-            ' Only PdfException reaches here, and its message is spoken.
+            ' A PdfException, a size that is no number or an image that can't be read: its message
+            ' is spoken.
             PDF_Error_Message.Speak("Error In Processing Pdf, Because " & ex.Message)
+        Finally
+            ' Closing the document closed the file already; after an error this releases it.
+            If pdfStream IsNot Nothing Then pdfStream.Close()
         End Try
 
     End Sub

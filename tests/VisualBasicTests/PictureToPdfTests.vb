@@ -79,7 +79,7 @@ Public Class PictureToPdfTests
     End Sub
 
     <Fact>
-    Public Sub APdfExceptionIsSpoken()
+    Public Sub APdfExceptionOrASizeThatIsNoNumberIsSpoken()
         ' A JPEG whose embedded colour profile has two components, which PDF cannot hold.
         Dim picture = MakeJpeg(80, 60, Color.Green)
         Dim profile(131) As Byte
@@ -96,6 +96,15 @@ Public Class PictureToPdfTests
                                         End Using
                                     End Sub)
         Assert.Contains("Error In Processing Pdf, Because 2 Component(s) is not supported", spoken)
+        ' So is a width that is no number.
+        spoken = Dialogs.Spoken(Sub()
+                                    Using form = Converter(MakeJpeg(80, 60, Color.Green))
+                                        form.widthvalue.Text = ""
+                                        AnswerFile(TempFile(".pdf"))
+                                        form.Button1.PerformClick()
+                                    End Using
+                                End Sub)
+        Assert.Contains("Error In Processing Pdf, Because Conversion from string """" to type 'Single' is not valid.", spoken)
     End Sub
 
 End Class
