@@ -197,7 +197,7 @@ Public Class Den
             ' be dropped above the tank floor.
             inCage = (gerbil0.Left > Tank.Left) And _
                      (gerbil0.Left + gerbil0.Width < Tank.Left + Tank.Width) And _
-                     (gerbil0.Top + gerbil0.Height <= tankLevel)
+                     (gerbil0.Top <= tankLevel)
 
 
             If inCage Then   'fall to bottom of tank
@@ -215,7 +215,7 @@ Public Class Den
         ElseIf state = gerbilState.gerbilFacingRightBeingDragged Then
             inCage = (gerbil1.Left > Tank.Left) And _
                 (gerbil1.Left + gerbil1.Width < Tank.Left + Tank.Width) And _
-                (gerbil1.Top + gerbil0.Height <= tankLevel)
+                (gerbil1.Top <= tankLevel)
 
             'drop the gerbil with the mouse.  Use joys of gravity.
             If inCage Then   'fall to bottom of tank
@@ -235,9 +235,10 @@ Public Class Den
 
     Private Sub Slow_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slow.Click
         freezeRate += 5
-        ' VB "/" gives a Double, which is rounded when stored in the Integer. For example,
-        ' freezeRate 35 gives 65/6 = 10.83, stored as 11. At 100, speed becomes 0.
-        speed = (100 - freezeRate) / 6
+        ' VB "/" gives a Double, which is rounded when stored in the Integer. The starting
+        ' freezeRate 30 gives 70/14 = 5, the starting speed; 35 gives 65/14 = 4.64, stored as 5,
+        ' and the gerbil pauses more often. At 100, speed becomes 0.
+        speed = (100 - freezeRate) / 14
         ' Steps of 5 starting from 30 land exactly on 100 and 0, so these equality checks depend
         ' on the step size dividing 70 and 30.
         If freezeRate = 100 Then Slow.Enabled = False
@@ -246,7 +247,7 @@ Public Class Den
 
     Private Sub Fast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Fast.Click
         freezeRate -= 5
-        speed = (100 - freezeRate) / 6
+        speed = (100 - freezeRate) / 14
         If freezeRate = 0 Then Fast.Enabled = False
         Slow.Enabled = True
 

@@ -75,9 +75,17 @@ Public Class GerbilGameTests
     End Sub
 
     <Fact>
-    Public Sub SlowerAndFasterStopAtTheirEnds()
+    Public Sub SlowerSlowsTheGerbilAndSlowerAndFasterStopAtTheirEnds()
         Using form = Started()
-            For click = 1 To 14
+            ' One click slower: the gerbil's steps stay no longer than the starting 5 pixels.
+            Assert.True(PumpUntil(Function() form.gerbil0.Visible OrElse form.gerbil1.Visible))
+            Dim lefts As New List(Of Integer)
+            AddHandler form.Timer1.Tick, Sub() lefts.Add(Gerbil(form).Left)
+            form.Slow.PerformClick()
+            PumpUntil(Function() False, 2)
+            Dim steps = lefts.Skip(1).Select(Function(left, tick) Math.Abs(left - lefts(tick))).ToList()
+            Assert.InRange(steps.Max(), 1, 5)
+            For click = 2 To 14
                 Assert.True(form.Slow.Enabled)
                 form.Slow.PerformClick()
                 Assert.True(form.Fast.Enabled)
