@@ -112,7 +112,11 @@ Public Class Form2
                 RichTextBox1.SelectionStart = selectionStart
                 RichTextBox1.SelectionLength = selectionLength
             Next
-            RichTextBox1.Text = Intellisense.SelectedItems(0).ToString
+            ' The word chosen in the Intellisense list goes in at the caret, once: the list's
+            ' selection is cleared first, so the TextChanged that the insert raises adds no more.
+            Dim word As String = Intellisense.SelectedItems(0).ToString
+            Intellisense.ClearSelected()
+            RichTextBox1.SelectedText = word
 
         Catch ex As Exception
 
@@ -187,9 +191,8 @@ Public Class Form2
                 save.Filter = "Batch File | *.bat | Visual Basic Script | *.vbs | Java Script (*.js) | *.js"
                 If save.ShowDialog = Windows.Forms.DialogResult.OK Then
                     Me.RichTextBox1.SaveFile(save.FileName, RichTextBoxStreamType.PlainText)
-
+                    MsgBox("Save Completed; Click The Play Button To Run Script", MsgBoxStyle.Information)
                 End If
-                MsgBox("Save Completed; Click The Play Button To Run Script", MsgBoxStyle.Information)
             End If
         End Try
     End Sub

@@ -152,11 +152,18 @@ Public Class ScriptStudioTests
     End Sub
 
     <Fact>
-    Public Sub CtrlShowsTheIntellisenseListAndEscapeHidesIt()
+    Public Sub CtrlShowsTheIntellisenseListWhoseChosenWordGoesInAndEscapeHidesIt()
         Using form = Editor()
             Raise(form, "OnKeyDown", New KeyEventArgs(Keys.ControlKey))
             Assert.True(form.Intellisense.Visible)
             Assert.Equal({"Dim", "tracert", "MsgBox", "Ping", "If"}, form.Intellisense.Items.Cast(Of String)())
+            ' The word chosen in the list goes in at the caret with the next keystroke, once.
+            form.RichTextBox1.SelectedText = "Dim x"
+            form.Intellisense.SelectedIndex = 3
+            For Each character In "  "
+                form.RichTextBox1.SelectedText = character
+            Next
+            Assert.Equal("Dim x Ping ", form.RichTextBox1.Text)
             Raise(form, "OnKeyDown", New KeyEventArgs(Keys.Escape))
             Assert.False(form.Intellisense.Visible)
             Assert.Equal(0, form.Intellisense.Items.Count)
