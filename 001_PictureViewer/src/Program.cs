@@ -1,19 +1,6 @@
 using System;
 using System.Windows.Forms;
 
-static class Program
-{
-    /// <summary>
-    /// These properties only read the fields set in Main, so they are null until Main assigns them.
-    /// </summary>
-    public static Form MainForm =>
-        PictureViewer.ImageViewer.MainForm;
-    public static PictureBox ImageBox =>
-        PictureViewer.ImageViewer.ImageBox;
-    public static OpenFileDialog opendlg =>
-        PictureViewer.ImageViewer.OpenDialog;
-}
-
 namespace PictureViewer
 {
     static class ImageViewer {
@@ -23,26 +10,23 @@ namespace PictureViewer
         [System.STAThreadAttribute()]
         public static void Main()
         {
-            var form = new Form();
-            form.Visible = true;
-            form.TopMost = true;
-            form.Text = "Picture Viewer";
-            MainForm = form;
-            var imageBox = new PictureBox();
-            ImageBox = imageBox;
-            var openDialog = new OpenFileDialog();
-            OpenDialog = openDialog;
+            MainForm = new Form();
+            MainForm.Visible = true;
+            MainForm.TopMost = true;
+            MainForm.Text = "Picture Viewer";
+            ImageBox = new PictureBox();
+            OpenDialog = new OpenFileDialog();
 
-            // Set properties of opendlg
-            Program.opendlg.Title = "Choose An Image To View";
+            // Set properties of OpenDialog
+            OpenDialog.Title = "Choose An Image To View";
             // Filter entries alternate label and pattern, giving three choices.
-            Program.opendlg.Filter = "Jpeg | *.jpg | Bitmap | *.bmp | All Image Files | *.*";
+            OpenDialog.Filter = "Jpeg | *.jpg | Bitmap | *.bmp | All Image Files | *.*";
 
             // Show Dialog
-            var result = Program.opendlg.ShowDialog();
+            var result = OpenDialog.ShowDialog();
 
             // ImageBox
-            Program.ImageBox.Dock = DockStyle.Fill;
+            ImageBox.Dock = DockStyle.Fill;
 
             // When the dialog is cancelled, or the chosen file is no picture, the empty picture box
             // is still added, so the window opens blank.
@@ -52,7 +36,7 @@ namespace PictureViewer
                 // with OutOfMemoryException.
                 try
                 {
-                    Program.ImageBox.Load(Program.opendlg.FileName);
+                    ImageBox.Load(OpenDialog.FileName);
                 }
                 catch (Exception ex) when (ex is ArgumentException || ex is OutOfMemoryException)
                 {
@@ -60,11 +44,11 @@ namespace PictureViewer
                 }
             }
 
-            Program.MainForm.Controls.Add(Program.ImageBox);
+            MainForm.Controls.Add(ImageBox);
 
             // Application.Run shows the form and runs the message loop until it closes. The form
             // was made visible earlier so it exists before the dialog opens.
-            Application.Run(Program.MainForm);
+            Application.Run(MainForm);
         }
     }
 }
