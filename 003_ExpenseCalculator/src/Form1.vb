@@ -10,8 +10,8 @@ Public Class Form1
             Water = TextBox1.Text
             Electric = TextBox2.Text
             Mortgage = TextBox3.Text
-            Realstate = TextBox4.Text
-            Grocery = TextBox5.Text
+            Grocery = TextBox4.Text
+            Realstate = TextBox5.Text
             Income = TextBox6.Text
             Gas = TextBox7.Text
 
@@ -85,13 +85,13 @@ Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
 
-        Dim Mortgage, Total, MorPer As Object
+        Dim Grocery, Total, GroPer As Object
 
         Try
             Total = TextBox15.Text
-            Mortgage = TextBox4.Text
-            MorPer = Mortgage / Total
-            TextBox11.Text = MorPer
+            Grocery = TextBox4.Text
+            GroPer = Grocery / Total
+            TextBox11.Text = GroPer
         Catch ex As InvalidCastException
             MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
         End Try
@@ -100,13 +100,13 @@ Public Class Form1
 
     Private Sub Button7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
-        Dim GroPer, Total, Grocery As Object
+        Dim RealPer, Total, Realstate As Object
 
         Try
             Total = TextBox15.Text
-            Grocery = TextBox5.Text
-            GroPer = Grocery / Total
-            TextBox12.Text = GroPer
+            Realstate = TextBox5.Text
+            RealPer = Realstate / Total
+            TextBox12.Text = RealPer
         Catch ex As InvalidCastException
             MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
         End Try
@@ -130,13 +130,13 @@ Public Class Form1
 
     Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
 
-        Dim Total, Electric, ElecPer As Single
+        Dim Total, Mortgage, MorPer As Single
 
         Try
             Total = TextBox15.Text
-            Electric = TextBox3.Text
-            ElecPer = Electric / Total
-            TextBox10.Text = ElecPer
+            Mortgage = TextBox3.Text
+            MorPer = Mortgage / Total
+            TextBox10.Text = MorPer
         Catch ex As InvalidCastException
             MsgBox("Please Enter A Number In Each Box.", MsgBoxStyle.Exclamation)
         End Try
