@@ -37,24 +37,24 @@ Public Class Form1
             ' The folder text is joined to the name with no separator added, so the folder must
             ' end in a backslash, as the default value does.
             Dim file As String = TextBox1.Text & TextBox2.Text
-            Dim e1 As AnimatedGifEncoder = New AnimatedGifEncoder
-            e1.Start(file)
+            Dim encoder As AnimatedGifEncoder = New AnimatedGifEncoder
+            encoder.Start(file)
             ' Empty or non-numeric delay text throws here and ends up in the message box below.
-            e1.SetDelay(CInt(TextBox3.Text))
+            encoder.SetDelay(CInt(TextBox3.Text))
             ' A repeat count of 0 makes the animation loop forever.
-            e1.SetRepeat(0)
+            encoder.SetRepeat(0)
             For i = 0 To lstFrames.Items.Count - 1
                 Using frame As Image = Image.FromFile(CStr(lstFrames.Items.Item(i)))
-                    e1.AddFrame(frame)
+                    encoder.AddFrame(frame)
                 End Using
             Next i
             ' The file must be finished before the decoder reads it back.
-            e1.Finish()
+            encoder.Finish()
 
-            Dim d As GifDecoder = New GifDecoder
-            d.Read(file)
-            For i = 0 To d.GetFrameCount() - 1
-                Dim frame As Image = d.GetFrame(i)
+            Dim decoder As GifDecoder = New GifDecoder
+            decoder.Read(file)
+            For i = 0 To decoder.GetFrameCount() - 1
+                Dim frame As Image = decoder.GetFrame(i)
                 ' Each frame gets a fresh GUID suffix, so repeated runs never overwrite earlier
                 ' frames.
                 frame.Save(file & Guid.NewGuid.ToString & ".png", System.Drawing.Imaging.ImageFormat.Png)
