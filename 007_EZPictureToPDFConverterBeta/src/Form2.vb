@@ -21,7 +21,7 @@ Public Class Form2
 
             'Set PDF Variables
             Dim pdfDoc As New Document
-            Dim PDFfilelocation As String
+            Dim imageFileLocation As String
             Dim pdfImage As iTextSharp.text.Image
 
             ' FileMode.Create empties any existing file at this path as soon as the writer is
@@ -38,16 +38,16 @@ Public Class Form2
 
 
             'Set pdf location of image
-            PDFfilelocation = TextBox1.Text()
+            imageFileLocation = TextBox1.Text()
             ' ScaleToFit below keeps the aspect ratio, so an 800 by 600 picture fitted to 400 by
             ' 400 becomes 400 by 300.
-            pdfImage = iTextSharp.text.Image.GetInstance(PDFfilelocation)
+            pdfImage = iTextSharp.text.Image.GetInstance(imageFileLocation)
 
             'Set size of image
             pdfImage.ScaleToFit(CSng(widthvalue.Text), CSng(heightvalue.Text))
 
             'Set alignment of image
-            pdfImage.Alignment = 1
+            pdfImage.Alignment = iTextSharp.text.Image.MIDDLE_ALIGN
 
             'Add Conversion Into PDF
             pdfDoc.Add(pdfImage)
