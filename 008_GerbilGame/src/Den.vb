@@ -27,10 +27,7 @@ Public Class Den
     Private offx As Integer              'x offset between mouse click and gerbil top/left corner
     Private offy As Integer              'y offset between mouse click and gerbil top/left corner
     Private stopheight As Integer        'stop falling when this height is reached
-    ''' <summary>
-    ''' Holds a gerbilState value, applied once stopheight is reached.
-    ''' </summary>
-    Private newstate As Integer          'what action gerbil will take when the stopheight is reached
+    Private newstate As gerbilState      'what action gerbil will take when the stopheight is reached
     Private reverseRate As Integer       'randomly switch direction every 10%
     Private freezeRate As Integer        'randomly stop every 30%
 
