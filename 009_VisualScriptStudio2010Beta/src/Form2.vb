@@ -132,7 +132,7 @@ Public Class Form2
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' ShowDialog blocks here until Form1 closes, so the tooltip is set up only after that.
         Me.Visible = False
         Form1.ShowDialog()
